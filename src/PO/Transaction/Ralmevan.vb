@@ -1,0 +1,385 @@
+Imports Fennoren.Shopaid
+Imports Fennoren.Shopaid.Interfaces
+Imports Fennoren.Shopaid.Data4Sql
+Imports Fennoren.Web.Util4POPrint
+Imports System.Data.Common
+Imports System.Xml
+Imports DevExpress.XtraReports
+Imports DevExpress.XtraReports.UI
+
+Namespace PO.Transaction
+''' <summary>
+''' Builds the purchase-order print for one store, series, number and date. The values are set
+''' through the IPOPrint properties before CreatePrint is called.
+''' </summary>
+Public Class Ralmevan
+    Implements IPOPrint
+
+    Dim Print_StoreCode As Integer
+    Dim Print_TerminalNumber As Integer
+    Dim Print_TransactionDate As Date
+    Dim Print_TransactionNumber As Integer
+    Dim Print_TransactionSeries As String
+    Dim Print_Type As String
+    Dim Print_FilePath As String
+    Dim Print_Mode As String
+    Dim Print_IsPending As Boolean
+
+    Dim Con As DbConnection
+    Dim Cmd As DbCommand
+
+    Dim ParentFolderName As String
+    Dim ParamTable As Hashtable
+
+    Public Function CreatePrint() As Object Implements Interfaces.IPOPrint.CreatePrint
+        Dim POCopyHeader4Print As String
+        Dim POCopyDetail4Print As String
+        Dim dsPO As DataSet
+        Dim doc, detdoc As XmlDocument
+        Dim nPolist As XmlNodeList
+        Dim nodeList As Object
+        Dim nodePOHeader As XmlNode
+        Dim report As RPOBill4Ralmevan
+        Dim nRecordCount As Integer
+        Dim sFormat As String
+        Dim dtTaxTable As DataTable
+        Dim TaxRow, newTaxRow As DataRow
+        Dim StoreAmt As String
+        Dim store As Store
+        Dim ParamTable As Hashtable
+
+        Dim stroreAdd1 As New Text.StringBuilder()
+        Dim printSuppAdd1 As New Text.StringBuilder
+
+        Dim dcPrimary(1) As DataColumn
+        Dim dblSubTotal As Double = 0.00
+        ' The connection is held in a field and closed in Finally whether or not the report was
+        ' built.
+        Try
+            Con = Web.Help.HELPER.GetConnection()
+            If Con.State <> ConnectionState.Open Then
+                Con.Open()
+            End If
+
+            ' The commas only switch digit grouping on, and the group sizes come from the current
+            ' culture. Because the integer part is all '#', 0.5 prints as ".50" with no leading
+            ' zero.
+            sFormat = "##,##,##,###.00"
+            report = New RPOBill4Ralmevan
+            ParamTable = New Hashtable
+            ParamTable.Add("PODate", Print_TransactionDate)
+            ParamTable.Add("POSeries", Print_TransactionSeries)
+            ParamTable.Add("PONumber", Print_TransactionNumber)
+            ParamTable.Add("SCode", Print_StoreCode)
+            ParamTable.Add("Status", IsPending)
+            POCopyHeader4Print = POPrintHelper.GetPOCopyHeader4Print(Con, ParamTable, "0.00")
+            POCopyDetail4Print = POPrintHelper.GetPOCopyDetail4Print(Con, ParamTable, "0.00")
+
+            ' A result without the expected root tag is treated as an error message from the
+            ' procedure. Its name is appended, and the whole string is thrown instead of being
+            ' parsed.
+            If POCopyHeader4Print.Contains("<POCopy>") Then
+                doc = New XmlDocument
+                If Not (POCopyHeader4Print Is Nothing) Then
+                    doc.LoadXml(POCopyHeader4Print)
+                End If
+            Else
+                Throw New ApplicationException(POCopyHeader4Print & " - ssp_POCopyHeaderXML")
+            End If
+            ' The detail result gets the same check as the header, keyed on its own root tag.
+            If POCopyDetail4Print.Contains("<PODetails>") Then
+                detdoc = New XmlDocument
+                If Not (POCopyDetail4Print Is Nothing) Then
+                    detdoc.LoadXml(POCopyDetail4Print)
+                End If
+            Else
+                Throw New ApplicationException(POCopyDetail4Print & " - ssp_POCopyDetailXML")
+            End If
+
+            Dim strrr As New IO.StringReader(POCopyDetail4Print)
+            dsPO = New DataSet("Products")
+            dsPO.ReadXml(strrr)
+
+            nRecordCount = dsPO.Tables(0).Rows.Count
+            nodePOHeader = doc.DocumentElement.SelectSingleNode("//POCopy/PO")
+
+            nPolist = detdoc.DocumentElement.SelectNodes("//PODetails/PODetail")
+
+            ' The label is rewritten on every pass, so it ends up showing the running total after
+            ' the last line. With no detail lines it keeps its designer text.
+            For Each nodeList In nPolist
+                ' Val reads the leading number only, so a missing or malformed NetAmount adds 0.
+                dblSubTotal += Val(nodeList.Attributes("NetAmount").value)
+                report.lblSubTotal.Text = "Rs." & Format(dblSubTotal, sFormat)
+            Next
+
+            store = New Store("StoreCode = " & Print_StoreCode, Con)
+
+            If store.Address1 <> "" Or store.Address1 IsNot Nothing Then
+                StoreAmt = store.Address1
+            Else
+                StoreAmt = store.Address1
+            End If
+            report.lblHeader.Text = StoreAmt
+
+            report.lblInvoice.Text = nodePOHeader.Attributes("PODate").Value
+            ' Both attributes are strings, so + concatenates them. For example, series "A" and
+            ' number "123" print as "A123".
+            report.lblInvoiceNo.Text = nodePOHeader.Attributes("POSeries").Value + _
+                                    nodePOHeader.Attributes("PONumber").Value
+            If store.address1 <> "" Then
+                report.lblStoreName.Text = store.Address1
+            End If
+            If store.address2 <> "" Then
+                stroreAdd1.Append(store.address2 & "," & vbNewLine)
+            End If
+
+            If store.Address3 <> "" Then
+                stroreAdd1.Append(store.Address3 & "," & vbNewLine)
+            End If
+
+            ' The city line is written only when a pincode exists. Without one, the city is looked
+            ' up but not printed.
+            If store.City <> 0 Then
+                Dim storeCity As New City("CityCode=" & store.City, Con)
+                Dim cyname As String
+                cyname = storeCity.CityName
+
+                If store.pincode <> "" Then
+                    stroreAdd1.Append(cyname & "-" & store.Pincode & vbNewLine)
+                End If
+
+            End If
+
+            If store.LandLine <> "" Then
+                report.lblSTel.Text = store.LandLine
+            End If
+
+            If store.Fax <> "" Then
+                report.lblTFax.Text = store.Fax
+            End If
+
+            If store.CSTNumber <> "" Then
+                report.txtCSTCas.Text = ":" & store.CSTNumber & " w.e.f. 12th Aug 2009"
+            End If
+
+            If store.TINNumber <> "" Then
+                report.lblTinNo.Text = ":" & store.TINNumber & " w.e.f. 12th Aug 2009"
+            End If
+
+            Dim spp As Supplier
+            spp = Nothing
+
+            ' A supplier code of 0 or a non-numeric one skips the supplier block, so the supplier
+            ' address and tax labels stay empty.
+            If Val(nodePOHeader.Attributes("SupplierCode").Value) <> 0 Then
+
+                ' Single quotes are doubled because the code is embedded in a quoted filter
+                ' string.
+                spp = New Supplier("SupplierCode='" & Replace(nodePOHeader.Attributes("SupplierCode").Value, "'", "''") & "'", Con)
+
+                printSuppAdd1.Append(spp.SupplierName & "," & vbNewLine)
+                If spp.SPAddress1 <> "" Then
+                    printSuppAdd1.Append(spp.SPAddress1 & "," & vbNewLine)
+                End If
+
+                If spp.SPAddress2 <> "" Then
+                    printSuppAdd1.Append(spp.SPAddress2 & "," & vbNewLine)
+                End If
+
+                If spp.SPAddress3 <> "" Then
+                    printSuppAdd1.Append(spp.SPAddress3 & "," & vbNewLine)
+                End If
+                If spp.SPCity <> 0 Then
+                    Dim storeCity As New City("CityCode=" & spp.SPCity, Con)
+                    Dim cyname As String
+                    cyname = storeCity.CityName
+
+                    If spp.SPPinCode <> "" Then
+                        printSuppAdd1.Append(cyname & "-" & spp.SPPinCode & vbNewLine)
+                    End If
+
+                End If
+
+                If spp.TDTINNumber <> "" Then
+                    report.lblSuppVATNo.Text = ":" & spp.TDTINNumber
+                End If
+
+                If spp.TDCSTNumber <> "" Then
+                    report.lblSuppCSTNo.Text = ":" & spp.TDCSTNumber
+                End If
+
+            End If
+
+
+            report.lblSuppAddress.Text = printSuppAdd1.ToString()
+            report.txtStoreAddress.Text = stroreAdd1.ToString()
+
+            ' Each call builds a new report, so the bindings below are added once per report
+            ' instance.
+            report.DataSource = dsPO
+            report.DataMember = "Products"
+
+            report.txtDescription.DataBindings.Add("Text", dsPO, "Products.ProductName")
+            report.txtQty.DataBindings.Add("Text", dsPO, "Products.StockOrdered")
+            report.txtEAN.DataBindings.Add("Text", dsPO, "Products.EANCode")
+            report.txtUnit.DataBindings.Add("Text", dsPO, "Products.UnitDescription")
+            report.txtAmount.DataBindings.Add("Text", dsPO, "Products.TotalPrice")
+            report.txtUnitPrice.DataBindings.Add("Text", dsPO, "Products.PurchasePrice")
+            report.txtVAT.DataBindings.Add("Text", dsPO, "Products.TaxDescription")
+
+#Region "TaxTotal"
+            dtTaxTable = New DataTable("TaxTable")
+            dtTaxTable.Columns.Add(New DataColumn("TaxDesc", System.Type.GetType("System.String")))
+            dtTaxTable.Columns.Add(New DataColumn("TaxAmt", System.Type.GetType("System.Decimal")))
+
+            ' The primary key on TaxDesc is what lets Rows.Find below locate an existing rate.
+            dcPrimary(0) = dtTaxTable.Columns("TaxDesc")
+            dtTaxTable.PrimaryKey = dcPrimary
+
+            ' Lines with the same TaxDescription are merged into one row. For example, two "5%"
+            ' lines with Vat 3 and 4 give a single row with 7. Rows keep the order in which each
+            ' description first appears.
+            For Each TaxRow In dsPO.Tables(0).Rows
+                newTaxRow = dtTaxTable.Rows.Find(TaxRow.Item("TaxDescription"))
+                If Not (newTaxRow Is Nothing) Then
+                    newTaxRow.Item(1) = Val(newTaxRow.Item(1)) + Val(TaxRow.Item("Vat"))
+                Else
+                    newTaxRow = dtTaxTable.NewRow()
+                    newTaxRow.Item(0) = TaxRow.Item("TaxDescription")
+                    newTaxRow.Item(1) = TaxRow.Item("Vat")
+                    dtTaxTable.Rows.Add(newTaxRow)
+                End If
+                dtTaxTable.AcceptChanges()
+            Next
+
+            Dim StrStyle As String = "Tahoma"
+            Dim Size As Integer = 8
+            Dim Style As System.Drawing.Font = New System.Drawing.Font(StrStyle, Size, Drawing.FontStyle.Regular)
+
+            Dim i As Integer
+
+            ' The first entry ends with " ; " and later ones with ";". With two rates the text
+            ' reads "Rs.7.00  @  <rate1> ; Rs.2.00  @  <rate2>;".
+            For i = 0 To dtTaxTable.Rows.Count - 1
+                newTaxRow = dtTaxTable.Rows.Item(i)
+                Select Case i + 1
+                    Case 1
+                        report.lblDesc.Text = "Rs." & Format(newTaxRow.Item("TaxAmt"), sFormat) & _
+                        "  @  " & newTaxRow.Item("TaxDesc") & " ; "
+                    Case Else
+                        report.lblDesc.Text = report.lblDesc.Text & "Rs." & Format(newTaxRow.Item("TaxAmt"), sFormat) & _
+                        "  @  " & newTaxRow.Item("TaxDesc") & ";"
+                End Select
+            Next
+
+
+            ' The grand total is the sum of line NetAmount values plus the header's TotalVat, not
+            ' the per-rate tax summary. For example, NetAmount 100.50 and 200 with TotalVat 15
+            ' gives Rs.315.50. A missing or non-numeric TotalVat counts as 0 through Val.
+            report.lblTotal.Text = "Rs." & Format(dblSubTotal + Val(nodePOHeader.Attributes("TotalVat").Value), sFormat)
+#End Region
+
+            Return report
+
+        Catch ex As Exception
+            Throw ex
+        Finally
+            If Con.State <> ConnectionState.Closed Then
+                Con.Close()
+            End If
+        End Try
+    End Function
+
+    Public Property FilePath As String Implements Interfaces.IPOPrint.FilePath
+        Get
+            Return Print_FilePath
+        End Get
+        Set(ByVal value As String)
+            Print_FilePath = value
+        End Set
+    End Property
+
+    Public Property Mode As String Implements Interfaces.IPOPrint.Mode
+        Get
+            Return Print_Mode
+        End Get
+        Set(ByVal value As String)
+            Print_Mode = value
+        End Set
+    End Property
+
+    Public Property StoreCode As Integer Implements Interfaces.IPOPrint.StoreCode
+        Get
+            Return Print_StoreCode
+        End Get
+        Set(ByVal value As Integer)
+            Print_StoreCode = value
+        End Set
+    End Property
+
+    Public Property TerminalNumber As Integer Implements Interfaces.IPOPrint.TerminalNumber
+        Get
+            Return Print_TerminalNumber
+        End Get
+        Set(ByVal value As Integer)
+            Print_TerminalNumber = value
+        End Set
+    End Property
+
+    Public Property TransactionDate As Date Implements Interfaces.IPOPrint.TransactionDate
+        Get
+            Return Print_TransactionDate
+        End Get
+        Set(ByVal value As Date)
+            Print_TransactionDate = value
+        End Set
+    End Property
+
+    Public Property TransactionNumber As Integer Implements Interfaces.IPOPrint.TransactionNumber
+        Get
+            Return Print_TransactionNumber
+        End Get
+        Set(ByVal value As Integer)
+            Print_TransactionNumber = value
+        End Set
+    End Property
+
+    Public Property TransactionSeries As String Implements Interfaces.IPOPrint.TransactionSeries
+        Get
+            Return Print_TransactionSeries
+        End Get
+        Set(ByVal value As String)
+            Print_TransactionSeries = value
+        End Set
+    End Property
+
+    Public Property [Type] As String Implements Interfaces.IPOPrint.Type
+        Get
+            Return Print_Type
+        End Get
+        Set(ByVal value As String)
+            Print_Type = value
+        End Set
+    End Property
+
+    Public Property IsPending As Boolean Implements Interfaces.IPOPrint.IsPending
+        Get
+            Return Print_IsPending
+        End Get
+        Set(ByVal value As Boolean)
+            Print_IsPending = value
+        End Set
+    End Property
+
+
+    Public Property ImagePath As String Implements Interfaces.IPOPrint.ImagePath
+        Get
+
+        End Get
+        Set(ByVal value As String)
+
+        End Set
+    End Property
+End Class
+End Namespace
