@@ -99,6 +99,9 @@ Public Class Ralmevan
             Dim strrr As New IO.StringReader(POCopyDetail4Print)
             dsPO = New DataSet("Products")
             dsPO.ReadXml(strrr)
+            ' ReadXml names the table after the PODetail elements; the report's DataMember and
+            ' bindings below read it as "Products".
+            dsPO.Tables(0).TableName = "Products"
 
             nRecordCount = dsPO.Tables(0).Rows.Count
             nodePOHeader = doc.DocumentElement.SelectSingleNode("//POCopy/PO")
