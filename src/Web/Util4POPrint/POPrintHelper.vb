@@ -17,7 +17,7 @@ Public Class POPrintHelper
     ''' <summary>
     ''' Runs the procedure with the table's PODate, POSeries, PONumber, SCode and Status, and with
     ''' the text that it writes for an amount that the database holds empty. It returns the XML, or
-    ''' a message when no purchase order matches.
+    ''' the procedure's message when the purchase order or its lines are not found.
     ''' </summary>
     Private Shared Function CallPOCopy(ByVal Procedure As String, ByVal Con As DbConnection, ByVal ParamTable As Hashtable, ByVal NullAmount As String) As String
         Using Cmd As DbCommand = Con.CreateCommand()
