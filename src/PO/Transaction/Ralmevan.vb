@@ -288,7 +288,7 @@ Public Class Ralmevan
         Catch ex As Exception
             Throw ex
         Finally
-            If Con.State <> ConnectionState.Closed Then
+            If Con IsNot Nothing AndAlso Con.State <> ConnectionState.Closed Then
                 Con.Close()
             End If
         End Try
