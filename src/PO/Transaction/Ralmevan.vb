@@ -275,6 +275,7 @@ Public Class Ralmevan
                         "  @  " & newTaxRow.Item("TaxDesc") & ";"
                 End Select
             Next
+            Style.Dispose()
 
 
             ' The grand total is the sum of line NetAmount values plus the header's TotalVat, not
