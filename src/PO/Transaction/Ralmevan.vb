@@ -36,8 +36,8 @@ Public Class Ralmevan
         Dim POCopyDetail4Print As String
         Dim dsPO As DataSet
         Dim doc, detdoc As XmlDocument
-        Dim nPolist As XmlNodeList
-        Dim nodeList As Object
+        Dim nodePODetails As XmlNodeList
+        Dim nodePODetail As Object
         Dim nodePOHeader As XmlNode
         Dim report As RPOBill4Ralmevan
         Dim nRecordCount As Integer
@@ -48,8 +48,8 @@ Public Class Ralmevan
         Dim store As Store
         Dim ParamTable As Hashtable
 
-        Dim stroreAdd1 As New Text.StringBuilder()
-        Dim printSuppAdd1 As New Text.StringBuilder
+        Dim storeAddress As New Text.StringBuilder()
+        Dim supplierAddress As New Text.StringBuilder
 
         Dim dcPrimary(1) As DataColumn
         Dim dblSubTotal As Double = 0.00
@@ -96,9 +96,9 @@ Public Class Ralmevan
                 Throw New ApplicationException(POCopyDetail4Print & " - ssp_POCopyDetailXML")
             End If
 
-            Dim strrr As New IO.StringReader(POCopyDetail4Print)
+            Dim detailReader As New IO.StringReader(POCopyDetail4Print)
             dsPO = New DataSet("Products")
-            dsPO.ReadXml(strrr)
+            dsPO.ReadXml(detailReader)
             ' ReadXml names the table after the PODetail elements; the report's DataMember and
             ' bindings below read it as "Products".
             dsPO.Tables(0).TableName = "Products"
@@ -106,13 +106,13 @@ Public Class Ralmevan
             nRecordCount = dsPO.Tables(0).Rows.Count
             nodePOHeader = doc.DocumentElement.SelectSingleNode("//POCopy/PO")
 
-            nPolist = detdoc.DocumentElement.SelectNodes("//PODetails/PODetail")
+            nodePODetails = detdoc.DocumentElement.SelectNodes("//PODetails/PODetail")
 
             ' The label is rewritten on every pass, so it ends up showing the running total after
             ' the last line. With no detail lines it keeps its designer text.
-            For Each nodeList In nPolist
+            For Each nodePODetail In nodePODetails
                 ' Val reads the leading number only, so a missing or malformed NetAmount adds 0.
-                dblSubTotal += Val(nodeList.Attributes("NetAmount").value)
+                dblSubTotal += Val(nodePODetail.Attributes("NetAmount").Value)
                 report.lblSubTotal.Text = "Rs." & Format(dblSubTotal, sFormat)
             Next
 
@@ -130,15 +130,15 @@ Public Class Ralmevan
             ' number "123" print as "A123".
             report.lblInvoiceNo.Text = nodePOHeader.Attributes("POSeries").Value + _
                                     nodePOHeader.Attributes("PONumber").Value
-            If store.address1 <> "" Then
+            If store.Address1 <> "" Then
                 report.lblStoreName.Text = store.Address1
             End If
-            If store.address2 <> "" Then
-                stroreAdd1.Append(store.address2 & "," & vbNewLine)
+            If store.Address2 <> "" Then
+                storeAddress.Append(store.Address2 & "," & vbNewLine)
             End If
 
             If store.Address3 <> "" Then
-                stroreAdd1.Append(store.Address3 & "," & vbNewLine)
+                storeAddress.Append(store.Address3 & "," & vbNewLine)
             End If
 
             ' The city line is written only when a pincode exists. Without one, the city is looked
@@ -148,8 +148,8 @@ Public Class Ralmevan
                 Dim cyname As String
                 cyname = storeCity.CityName
 
-                If store.pincode <> "" Then
-                    stroreAdd1.Append(cyname & "-" & store.Pincode & vbNewLine)
+                If store.Pincode <> "" Then
+                    storeAddress.Append(cyname & "-" & store.Pincode & vbNewLine)
                 End If
 
             End If
@@ -170,8 +170,8 @@ Public Class Ralmevan
                 report.lblTinNo.Text = ":" & store.TINNumber & " w.e.f. 12th Aug 2009"
             End If
 
-            Dim spp As Supplier
-            spp = Nothing
+            Dim supplier As Supplier
+            supplier = Nothing
 
             ' A supplier code of 0 or a non-numeric one skips the supplier block, so the supplier
             ' address and tax labels stay empty.
@@ -179,44 +179,44 @@ Public Class Ralmevan
 
                 ' Single quotes are doubled because the code is embedded in a quoted filter
                 ' string.
-                spp = New Supplier("SupplierCode='" & Replace(nodePOHeader.Attributes("SupplierCode").Value, "'", "''") & "'", Con)
+                supplier = New Supplier("SupplierCode='" & Replace(nodePOHeader.Attributes("SupplierCode").Value, "'", "''") & "'", Con)
 
-                printSuppAdd1.Append(spp.SupplierName & "," & vbNewLine)
-                If spp.SPAddress1 <> "" Then
-                    printSuppAdd1.Append(spp.SPAddress1 & "," & vbNewLine)
+                supplierAddress.Append(supplier.SupplierName & "," & vbNewLine)
+                If supplier.SPAddress1 <> "" Then
+                    supplierAddress.Append(supplier.SPAddress1 & "," & vbNewLine)
                 End If
 
-                If spp.SPAddress2 <> "" Then
-                    printSuppAdd1.Append(spp.SPAddress2 & "," & vbNewLine)
+                If supplier.SPAddress2 <> "" Then
+                    supplierAddress.Append(supplier.SPAddress2 & "," & vbNewLine)
                 End If
 
-                If spp.SPAddress3 <> "" Then
-                    printSuppAdd1.Append(spp.SPAddress3 & "," & vbNewLine)
+                If supplier.SPAddress3 <> "" Then
+                    supplierAddress.Append(supplier.SPAddress3 & "," & vbNewLine)
                 End If
-                If spp.SPCity <> 0 Then
-                    Dim storeCity As New City("CityCode=" & spp.SPCity, Con)
+                If supplier.SPCity <> 0 Then
+                    Dim supplierCity As New City("CityCode=" & supplier.SPCity, Con)
                     Dim cyname As String
-                    cyname = storeCity.CityName
+                    cyname = supplierCity.CityName
 
-                    If spp.SPPinCode <> "" Then
-                        printSuppAdd1.Append(cyname & "-" & spp.SPPinCode & vbNewLine)
+                    If supplier.SPPinCode <> "" Then
+                        supplierAddress.Append(cyname & "-" & supplier.SPPinCode & vbNewLine)
                     End If
 
                 End If
 
-                If spp.TDTINNumber <> "" Then
-                    report.lblSuppVATNo.Text = ":" & spp.TDTINNumber
+                If supplier.TDTINNumber <> "" Then
+                    report.lblSuppVATNo.Text = ":" & supplier.TDTINNumber
                 End If
 
-                If spp.TDCSTNumber <> "" Then
-                    report.lblSuppCSTNo.Text = ":" & spp.TDCSTNumber
+                If supplier.TDCSTNumber <> "" Then
+                    report.lblSuppCSTNo.Text = ":" & supplier.TDCSTNumber
                 End If
 
             End If
 
 
-            report.lblSuppAddress.Text = printSuppAdd1.ToString()
-            report.txtStoreAddress.Text = stroreAdd1.ToString()
+            report.lblSuppAddress.Text = supplierAddress.ToString()
+            report.txtStoreAddress.Text = storeAddress.ToString()
 
             ' Each call builds a new report, so the bindings below are added once per report
             ' instance.
