@@ -37,14 +37,13 @@ Public Class Ralmevan
         Dim dsPO As DataSet
         Dim doc, detdoc As XmlDocument
         Dim nodePODetails As XmlNodeList
-        Dim nodePODetail As Object
+        Dim nodePODetail As XmlNode
         Dim nodePOHeader As XmlNode
         Dim report As RPOBill4Ralmevan
         Dim nRecordCount As Integer
         Dim sFormat As String
         Dim dtTaxTable As DataTable
         Dim TaxRow, newTaxRow As DataRow
-        Dim StoreAmt As String
         Dim store As Store
         Dim ParamTable As Hashtable
 
@@ -118,12 +117,7 @@ Public Class Ralmevan
 
             store = New Store("StoreCode = " & Print_StoreCode, Con)
 
-            If store.Address1 <> "" Or store.Address1 IsNot Nothing Then
-                StoreAmt = store.Address1
-            Else
-                StoreAmt = store.Address1
-            End If
-            report.lblHeader.Text = StoreAmt
+            report.lblHeader.Text = store.Address1
 
             report.lblInvoice.Text = nodePOHeader.Attributes("PODate").Value
             ' Both attributes are strings, so + concatenates them. For example, series "A" and
@@ -145,11 +139,9 @@ Public Class Ralmevan
             ' up but not printed.
             If store.City <> 0 Then
                 Dim storeCity As New City("CityCode=" & store.City, Con)
-                Dim cyname As String
-                cyname = storeCity.CityName
 
                 If store.Pincode <> "" Then
-                    storeAddress.Append(cyname & "-" & store.Pincode & vbNewLine)
+                    storeAddress.Append(storeCity.CityName & "-" & store.Pincode & vbNewLine)
                 End If
 
             End If
@@ -171,7 +163,6 @@ Public Class Ralmevan
             End If
 
             Dim supplier As Supplier
-            supplier = Nothing
 
             ' A supplier code of 0 or a non-numeric one skips the supplier block, so the supplier
             ' address and tax labels stay empty.
@@ -195,11 +186,9 @@ Public Class Ralmevan
                 End If
                 If supplier.SPCity <> 0 Then
                     Dim supplierCity As New City("CityCode=" & supplier.SPCity, Con)
-                    Dim cyname As String
-                    cyname = supplierCity.CityName
 
                     If supplier.SPPinCode <> "" Then
-                        supplierAddress.Append(cyname & "-" & supplier.SPPinCode & vbNewLine)
+                        supplierAddress.Append(supplierCity.CityName & "-" & supplier.SPPinCode & vbNewLine)
                     End If
 
                 End If
@@ -233,8 +222,8 @@ Public Class Ralmevan
 
 #Region "TaxTotal"
             dtTaxTable = New DataTable("TaxTable")
-            dtTaxTable.Columns.Add(New DataColumn("TaxDesc", System.Type.GetType("System.String")))
-            dtTaxTable.Columns.Add(New DataColumn("TaxAmt", System.Type.GetType("System.Decimal")))
+            dtTaxTable.Columns.Add(New DataColumn("TaxDesc", GetType(String)))
+            dtTaxTable.Columns.Add(New DataColumn("TaxAmt", GetType(Decimal)))
 
             ' The primary key on TaxDesc is what lets Rows.Find below locate an existing rate.
             dcPrimary(0) = dtTaxTable.Columns("TaxDesc")
@@ -256,9 +245,7 @@ Public Class Ralmevan
                 dtTaxTable.AcceptChanges()
             Next
 
-            Dim StrStyle As String = "Tahoma"
-            Dim Size As Integer = 8
-            Dim Style As System.Drawing.Font = New System.Drawing.Font(StrStyle, Size, Drawing.FontStyle.Regular)
+            Dim Style As New System.Drawing.Font("Tahoma", 8, Drawing.FontStyle.Regular)
 
             Dim i As Integer
 
