@@ -235,11 +235,11 @@ Public Class Ralmevan
             For Each TaxRow In dsPO.Tables(0).Rows
                 newTaxRow = dtTaxTable.Rows.Find(TaxRow.Item("TaxDescription"))
                 If Not (newTaxRow Is Nothing) Then
-                    newTaxRow.Item(1) = Val(newTaxRow.Item(1)) + Val(TaxRow.Item("Vat"))
+                    newTaxRow.Item("TaxAmt") = Val(newTaxRow.Item("TaxAmt")) + Val(TaxRow.Item("Vat"))
                 Else
                     newTaxRow = dtTaxTable.NewRow()
-                    newTaxRow.Item(0) = TaxRow.Item("TaxDescription")
-                    newTaxRow.Item(1) = TaxRow.Item("Vat")
+                    newTaxRow.Item("TaxDesc") = TaxRow.Item("TaxDescription")
+                    newTaxRow.Item("TaxAmt") = TaxRow.Item("Vat")
                     dtTaxTable.Rows.Add(newTaxRow)
                 End If
                 dtTaxTable.AcceptChanges()
