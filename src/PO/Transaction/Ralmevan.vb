@@ -26,10 +26,6 @@ Public Class Ralmevan
     Dim Print_IsPending As Boolean
 
     Dim Con As DbConnection
-    Dim Cmd As DbCommand
-
-    Dim ParentFolderName As String
-    Dim ParamTable As Hashtable
 
     Public Function CreatePrint() As Object Implements Interfaces.IPOPrint.CreatePrint
         Dim POCopyHeader4Print As String
@@ -40,7 +36,6 @@ Public Class Ralmevan
         Dim nodePODetail As XmlNode
         Dim nodePOHeader As XmlNode
         Dim report As RPOBill4Ralmevan
-        Dim nRecordCount As Integer
         Dim sFormat As String
         Dim dtTaxTable As DataTable
         Dim TaxRow, newTaxRow As DataRow
@@ -102,7 +97,6 @@ Public Class Ralmevan
             ' bindings below read it as "Products".
             dsPO.Tables(0).TableName = "Products"
 
-            nRecordCount = dsPO.Tables(0).Rows.Count
             nodePOHeader = doc.DocumentElement.SelectSingleNode("//POCopy/PO")
 
             nodePODetails = detdoc.DocumentElement.SelectNodes("//PODetails/PODetail")
