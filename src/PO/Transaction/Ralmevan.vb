@@ -104,7 +104,7 @@ Public Class Ralmevan
             ' The label is rewritten on every pass, so it ends up showing the running total after
             ' the last line. With no detail lines it keeps its designer text.
             For Each nodePODetail In nodePODetails
-                ' Val reads the leading number only, so a missing or malformed NetAmount adds 0.
+                ' Val reads the leading number only, so an empty or malformed NetAmount adds 0.
                 dblSubTotal += Val(nodePODetail.Attributes("NetAmount").Value)
                 report.lblSubTotal.Text = "Rs." & Format(dblSubTotal, sFormat)
             Next
@@ -261,7 +261,7 @@ Public Class Ralmevan
 
             ' The grand total is the sum of line NetAmount values plus the header's TotalVat, not
             ' the per-rate tax summary. For example, NetAmount 100.50 and 200 with TotalVat 15
-            ' gives Rs.315.50. A missing or non-numeric TotalVat counts as 0 through Val.
+            ' gives Rs.315.50. An empty or non-numeric TotalVat counts as 0 through Val.
             report.lblTotal.Text = "Rs." & Format(dblSubTotal + Val(nodePOHeader.Attributes("TotalVat").Value), sFormat)
 #End Region
 
